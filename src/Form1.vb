@@ -1,0 +1,122 @@
+Imports System.Net
+Imports System.IO
+
+Public Class Form1
+    Private Point As New Point
+    Private X As Integer, Y As Integer
+    Dim A As Integer
+    Dim B As Integer
+    Dim point2 As Point = New Point()
+
+    Private Sub Form_MouseMove(sender As Object, e As MouseEventArgs) Handles Button4.MouseMove
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Point = Control.MousePosition
+            Point.X -= X
+            Point.Y -= Y
+            Location = Point
+        End If
+    End Sub
+
+    Private Sub Form_MouseDown(sender As Object, e As MouseEventArgs) Handles Button4.MouseDown
+        X = Control.MousePosition.X - Location.X
+        Y = Control.MousePosition.Y - Location.Y
+    End Sub
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles registrationaccountpanel.Click
+        Panel1.Visible = True
+        Do Until Panel1.Width >= 387
+            Panel1.Width += 1
+        Loop
+    End Sub
+
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles Exitappbut.Click
+        Me.Close()
+    End Sub
+
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles MinimAppBut.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles RegisterAccount.Click
+        If registerusername.Text = "" Then
+            resultregisterbutton.ForeColor = Color.Red
+            resultregisterbutton.Text = "Username field is empty."
+        Else
+            If registerpassword.Text = "" Then
+                resultregisterbutton.ForeColor = Color.Red
+                resultregisterbutton.Text = "Password field is empty."
+            Else
+                If registeremail.Text = "" Then
+                    resultregisterbutton.ForeColor = Color.Red
+                    resultregisterbutton.Text = "Email field is empty."
+                Else
+                    If registerconfirmpassword.Text = "" Then
+                        resultregisterbutton.ForeColor = Color.Red
+                        resultregisterbutton.Text = "Password Confirmation field is empty."
+                    Else
+                        If registerpassword.Text = registerconfirmpassword.Text Then
+                        accountregistration()
+                        Else
+                            resultregisterbutton.ForeColor = Color.Red
+                            resultregisterbutton.Text = "Password and the confirmation password doesn't match."
+                        End If
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+    Sub accountregistration()
+        On Error GoTo GotoError
+        Dim result As String
+        Dim req As HttpWebRequest = HttpWebRequest.Create("http://localhost/Launcher/index.php?action=1&username=" & Uri.EscapeDataString(registerusername.Text) & "&password=" & Uri.EscapeDataString(registerpassword.Text) & "&confirmpass=" & Uri.EscapeDataString(registerconfirmpassword.Text) & "&email=" & Uri.EscapeDataString(registeremail.Text) & "")
+        Dim res As HttpWebResponse = req.GetResponse
+        Dim sr As New StreamReader(res.GetResponseStream)
+        Dim html As String = sr.ReadToEnd
+        result = html
+        If result = "3" Then
+            resultregisterbutton.ForeColor = Color.Lime
+            resultregisterbutton.Text = "Account successfully created, you may login now."
+            Timer1.Interval = 5000
+            Timer1.Start()
+            Exit Sub
+        ElseIf result = "2" Then
+            resultregisterbutton.ForeColor = Color.Red
+            resultregisterbutton.Text = "Account already exists, please try another one."
+            Exit Sub
+        End If
+GotoError:
+        resultregisterbutton.ForeColor = Color.Red
+        resultregisterbutton.Text = "404 Error, Unexpected error!"
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        Label1_Click(sender, e)
+    End Sub
+
+    Private Sub PictureBox4_MouseEnter(sender As Object, e As EventArgs) Handles registrationaccountpanel.MouseEnter, PictureBox4.MouseEnter, ccontrolpanel.MouseEnter, Panel2.MouseEnter
+        Panel2.Width = 139
+        ccontrolpanel.Text = "Control Panel"
+    End Sub
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Panel2.Width = 41
+    End Sub
+
+    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Panel1.Visible = False
+        Panel1.Width = 10
+        Timer1.Stop()
+    End Sub
+    Private Sub PictureBox4_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseEnter
+        If Panel2.Width = 139 Then
+            Panel2.Width = 41
+            ccontrolpanel.Text = "CP          ontrol Panel"
+        End If
+    End Sub
+End Class

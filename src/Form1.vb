@@ -101,7 +101,7 @@ GotoError:
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
-
+        Process.Start(Path.Combine(Application.StartupPath, "HorizonClient.exe"))
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click

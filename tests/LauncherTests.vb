@@ -12,6 +12,14 @@ Public Class LauncherTests
         Return form
     End Function
 
+    ' Lets the form handle its messages and timers until done, or until the time is up.
+    Friend Shared Sub PumpUntil(done As Func(Of Boolean), seconds As Integer)
+        Dim deadline = Date.Now.AddSeconds(seconds)
+        Do Until done() OrElse Date.Now > deadline
+            Application.DoEvents()
+        Loop
+    End Sub
+
     ' Raises a mouse or click event on a control as Windows Forms does when the pointer acts on it.
     Friend Shared Sub Raise(control As Control, method As String, e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {e})
@@ -53,10 +61,7 @@ Public Class LauncherTests
     Public Sub MinimizeAndCloseButtons()
         Using form = Open()
             form.MinimAppBut.PerformClick()
-            Dim deadline = Date.Now.AddSeconds(3)
-            Do While form.WindowState <> FormWindowState.Minimized AndAlso Date.Now < deadline
-                Application.DoEvents()
-            Loop
+            PumpUntil(Function() form.WindowState = FormWindowState.Minimized, 3)
             Assert.Equal(FormWindowState.Minimized, form.WindowState)
             form.Exitappbut.PerformClick()
             Assert.True(form.IsDisposed)
@@ -81,10 +86,7 @@ Public Class LauncherTests
             Assert.True(form.Panel1.Visible)
             Assert.Equal(387, form.Panel1.Width)
             form.Button3.PerformClick()
-            Dim deadline = Date.Now.AddSeconds(3)
-            Do While form.Panel1.Visible AndAlso Date.Now < deadline
-                Application.DoEvents()
-            Loop
+            PumpUntil(Function() Not form.Panel1.Visible, 3)
             Assert.False(form.Panel1.Visible)
             Assert.Equal(10, form.Panel1.Width)
             Raise(form.PictureBox4, "OnClick", EventArgs.Empty)

@@ -53,10 +53,7 @@ Public Class RegistrationTests
             form.RegisterAccount.PerformClick()
             Assert.Equal("Account already exists, please try another one.", form.resultregisterbutton.Text)
             Assert.Equal(Color.Red, form.resultregisterbutton.ForeColor)
-            Dim deadline = Date.Now.AddSeconds(6)
-            Do While form.Panel1.Visible AndAlso Date.Now < deadline
-                Application.DoEvents()
-            Loop
+            LauncherTests.PumpUntil(Function() Not form.Panel1.Visible, 6)
             Assert.False(form.Panel1.Visible)
         End Using
     End Sub

@@ -105,10 +105,10 @@ Public Class LauncherTests
                 Dim before = Process.GetProcesses().Select(Function(p) p.Id).ToArray()
                 form.Button1.PerformClick()
                 Dim started As Process = Nothing
-                Dim deadline = Date.Now.AddSeconds(5)
-                Do While started Is Nothing AndAlso Date.Now < deadline
-                    started = Process.GetProcesses().FirstOrDefault(Function(p) Not before.Contains(p.Id) AndAlso CommandLine(p).Contains(client))
-                Loop
+                PumpUntil(Function()
+                              started = Process.GetProcesses().FirstOrDefault(Function(p) Not before.Contains(p.Id) AndAlso CommandLine(p).Contains(client))
+                              Return started IsNot Nothing
+                          End Function, 5)
                 Assert.NotNull(started)
                 started.Kill()
             End Using

@@ -67,10 +67,17 @@ Public Class Form1
     Sub accountregistration()
         On Error GoTo GotoError
         Dim result As String
-        Dim req As HttpWebRequest = HttpWebRequest.Create("http://localhost/Launcher/index.php?action=1&username=" & Uri.EscapeDataString(registerusername.Text) & "&password=" & Uri.EscapeDataString(registerpassword.Text) & "&confirmpass=" & Uri.EscapeDataString(registerconfirmpassword.Text) & "&email=" & Uri.EscapeDataString(registeremail.Text) & "")
+        Dim req As HttpWebRequest = HttpWebRequest.Create("http://localhost/Launcher/index.php?action=1")
+        req.Method = "POST"
+        req.ContentType = "application/x-www-form-urlencoded"
+        Dim sw As New StreamWriter(req.GetRequestStream)
+        sw.Write("username=" & Uri.EscapeDataString(registerusername.Text) & "&password=" & Uri.EscapeDataString(registerpassword.Text) & "&confirmpass=" & Uri.EscapeDataString(registerconfirmpassword.Text) & "&email=" & Uri.EscapeDataString(registeremail.Text) & "")
+        sw.Close()
         Dim res As HttpWebResponse = req.GetResponse
         Dim sr As New StreamReader(res.GetResponseStream)
         Dim html As String = sr.ReadToEnd
+        sr.Close()
+        res.Close()
         result = html
         If result = "3" Then
             resultregisterbutton.ForeColor = Color.Lime

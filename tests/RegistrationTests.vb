@@ -8,13 +8,20 @@ Public Class RegistrationTests
         Implements IDisposable
 
         Private ReadOnly server As Process
+        Private ReadOnly requests As New Text.StringBuilder()
 
         Public Sub New()
             Dim folder = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
             Do Until Directory.Exists(Path.Combine(folder.FullName, "stubs"))
                 folder = folder.Parent
             Loop
-            server = Process.Start(New ProcessStartInfo("php", "-S localhost:80 -t stubs") With {.WorkingDirectory = folder.FullName, .UseShellExecute = False})
+            server = Process.Start(New ProcessStartInfo("php", "-S localhost:80 -t stubs") With {.WorkingDirectory = folder.FullName, .UseShellExecute = False, .RedirectStandardError = True})
+            AddHandler server.ErrorDataReceived, Sub(sender, e)
+                                                     SyncLock requests
+                                                         requests.AppendLine(e.Data)
+                                                     End SyncLock
+                                                 End Sub
+            server.BeginErrorReadLine()
             Dim deadline = Date.Now.AddSeconds(10)
             Do
                 Try
@@ -26,6 +33,15 @@ Public Class RegistrationTests
                 End Try
             Loop
         End Sub
+
+        ' The server's log: a line for each request, with its path and query.
+        Public ReadOnly Property Log As String
+            Get
+                SyncLock requests
+                    Return requests.ToString()
+                End SyncLock
+            End Get
+        End Property
 
         Public Sub Dispose() Implements IDisposable.Dispose
             server.Kill()
@@ -46,7 +62,8 @@ Public Class RegistrationTests
     <Fact>
     Public Sub NewAccountIsCreatedOnceAndThePanelCloses()
         Dim username = "player" & Guid.NewGuid().ToString("N")
-        Using service As New AccountService(), form = OpenPanel(username, "player@example.com", "secret", "secret")
+        Dim password = "secret" & Guid.NewGuid().ToString("N")
+        Using service As New AccountService(), form = OpenPanel(username, "player@example.com", password, password)
             form.RegisterAccount.PerformClick()
             Assert.Equal("Account successfully created, you may login now.", form.resultregisterbutton.Text)
             Assert.Equal(Color.Lime, form.resultregisterbutton.ForeColor)
@@ -55,6 +72,8 @@ Public Class RegistrationTests
             Assert.Equal(Color.Red, form.resultregisterbutton.ForeColor)
             LauncherTests.PumpUntil(Function() Not form.Panel1.Visible, 6)
             Assert.False(form.Panel1.Visible)
+            Assert.Contains("/Launcher/index.php?action=1", service.Log)
+            Assert.DoesNotContain(password, service.Log)
         End Using
     End Sub
 

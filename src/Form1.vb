@@ -21,22 +21,22 @@ Public Class Form1
         X = Control.MousePosition.X - Location.X
         Y = Control.MousePosition.Y - Location.Y
     End Sub
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles registrationaccountpanel.Click
+    Private Sub registrationaccountpanel_Click(sender As Object, e As EventArgs) Handles registrationaccountpanel.Click
         Panel1.Visible = True
         Do Until Panel1.Width >= 387
             Panel1.Width += 1
         Loop
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles Exitappbut.Click
+    Private Sub Exitappbut_Click(sender As Object, e As EventArgs) Handles Exitappbut.Click
         Me.Close()
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles MinimAppBut.Click
+    Private Sub MinimAppBut_Click(sender As Object, e As EventArgs) Handles MinimAppBut.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles RegisterAccount.Click
+    Private Sub RegisterAccount_Click(sender As Object, e As EventArgs) Handles RegisterAccount.Click
         If registerusername.Text = "" Then
             resultregisterbutton.ForeColor = Color.Red
             resultregisterbutton.Text = "Username field is empty."
@@ -96,7 +96,7 @@ GotoError:
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
-        Label1_Click(sender, e)
+        registrationaccountpanel_Click(sender, e)
     End Sub
 
     Private Sub PictureBox4_MouseEnter(sender As Object, e As EventArgs) Handles registrationaccountpanel.MouseEnter, PictureBox4.MouseEnter, ccontrolpanel.MouseEnter, Panel2.MouseEnter
@@ -107,7 +107,7 @@ GotoError:
         Panel2.Width = 41
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Process.Start(Path.Combine(Application.StartupPath, "HorizonClient.exe"))
     End Sub
 
@@ -120,7 +120,7 @@ GotoError:
         Panel1.Width = 10
         Timer1.Stop()
     End Sub
-    Private Sub PictureBox4_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseEnter
+    Private Sub Form1_MouseEnter(sender As Object, e As EventArgs) Handles Me.MouseEnter
         If Panel2.Width = 139 Then
             Panel2.Width = 41
             ccontrolpanel.Text = "CP          ontrol Panel"

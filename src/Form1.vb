@@ -4,9 +4,6 @@ Imports System.IO
 Public Class Form1
     Private Point As New Point
     Private X As Integer, Y As Integer
-    Dim A As Integer
-    Dim B As Integer
-    Dim point2 As Point = New Point()
 
     Private Sub Form_MouseMove(sender As Object, e As MouseEventArgs) Handles Button4.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -66,19 +63,17 @@ Public Class Form1
     End Sub
     Sub accountregistration()
         On Error GoTo GotoError
-        Dim result As String
         Dim req As HttpWebRequest = HttpWebRequest.Create("http://localhost/Launcher/index.php?action=1")
         req.Method = "POST"
         req.ContentType = "application/x-www-form-urlencoded"
         Dim sw As New StreamWriter(req.GetRequestStream)
-        sw.Write("username=" & Uri.EscapeDataString(registerusername.Text) & "&password=" & Uri.EscapeDataString(registerpassword.Text) & "&confirmpass=" & Uri.EscapeDataString(registerconfirmpassword.Text) & "&email=" & Uri.EscapeDataString(registeremail.Text) & "")
+        sw.Write("username=" & Uri.EscapeDataString(registerusername.Text) & "&password=" & Uri.EscapeDataString(registerpassword.Text) & "&confirmpass=" & Uri.EscapeDataString(registerconfirmpassword.Text) & "&email=" & Uri.EscapeDataString(registeremail.Text))
         sw.Close()
         Dim res As HttpWebResponse = req.GetResponse
         Dim sr As New StreamReader(res.GetResponseStream)
-        Dim html As String = sr.ReadToEnd
+        Dim result As String = sr.ReadToEnd
         sr.Close()
         res.Close()
-        result = html
         If result = "3" Then
             resultregisterbutton.ForeColor = Color.Lime
             resultregisterbutton.Text = "Account successfully created, you may login now."

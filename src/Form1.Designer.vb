@@ -27,7 +27,7 @@ Partial Class Form1
         Me.registerusername = New System.Windows.Forms.TextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Button3 = New System.Windows.Forms.Button()
-        Me.resultregisterbutton = New System.Windows.Forms.Label()
+        Me.resultregisterlabel = New System.Windows.Forms.Label()
         Me.RegisterAccount = New System.Windows.Forms.Button()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.registerconfirmpassword = New System.Windows.Forms.TextBox()
@@ -70,7 +70,7 @@ Partial Class Form1
         '
         Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(40, Byte), Integer))
         Me.Panel1.Controls.Add(Me.Button3)
-        Me.Panel1.Controls.Add(Me.resultregisterbutton)
+        Me.Panel1.Controls.Add(Me.resultregisterlabel)
         Me.Panel1.Controls.Add(Me.RegisterAccount)
         Me.Panel1.Controls.Add(Me.Label5)
         Me.Panel1.Controls.Add(Me.registerconfirmpassword)
@@ -98,15 +98,15 @@ Partial Class Form1
         Me.Button3.Text = "X"
         Me.Button3.UseVisualStyleBackColor = True
         '
-        'resultregisterbutton
+        'resultregisterlabel
         '
-        Me.resultregisterbutton.AutoSize = True
-        Me.resultregisterbutton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.resultregisterbutton.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.resultregisterbutton.Location = New System.Drawing.Point(26, 175)
-        Me.resultregisterbutton.Name = "resultregisterbutton"
-        Me.resultregisterbutton.Size = New System.Drawing.Size(0, 14)
-        Me.resultregisterbutton.TabIndex = 10
+        Me.resultregisterlabel.AutoSize = True
+        Me.resultregisterlabel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.resultregisterlabel.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.resultregisterlabel.Location = New System.Drawing.Point(26, 175)
+        Me.resultregisterlabel.Name = "resultregisterlabel"
+        Me.resultregisterlabel.Size = New System.Drawing.Size(0, 14)
+        Me.resultregisterlabel.TabIndex = 10
         '
         'RegisterAccount
         '
@@ -376,7 +376,7 @@ Partial Class Form1
 
     Friend WithEvents registerusername As TextBox
     Friend WithEvents Panel1 As Panel
-    Friend WithEvents resultregisterbutton As Label
+    Friend WithEvents resultregisterlabel As Label
     Friend WithEvents RegisterAccount As Button
     Friend WithEvents Label5 As Label
     Friend WithEvents registerconfirmpassword As TextBox

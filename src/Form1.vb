@@ -35,26 +35,26 @@ Public Class Form1
 
     Private Sub RegisterAccount_Click(sender As Object, e As EventArgs) Handles RegisterAccount.Click
         If registerusername.Text = "" Then
-            resultregisterbutton.ForeColor = Color.Red
-            resultregisterbutton.Text = "Username field is empty."
+            resultregisterlabel.ForeColor = Color.Red
+            resultregisterlabel.Text = "Username field is empty."
         Else
             If registerpassword.Text = "" Then
-                resultregisterbutton.ForeColor = Color.Red
-                resultregisterbutton.Text = "Password field is empty."
+                resultregisterlabel.ForeColor = Color.Red
+                resultregisterlabel.Text = "Password field is empty."
             Else
                 If registeremail.Text = "" Then
-                    resultregisterbutton.ForeColor = Color.Red
-                    resultregisterbutton.Text = "Email field is empty."
+                    resultregisterlabel.ForeColor = Color.Red
+                    resultregisterlabel.Text = "Email field is empty."
                 Else
                     If registerconfirmpassword.Text = "" Then
-                        resultregisterbutton.ForeColor = Color.Red
-                        resultregisterbutton.Text = "Password Confirmation field is empty."
+                        resultregisterlabel.ForeColor = Color.Red
+                        resultregisterlabel.Text = "Password Confirmation field is empty."
                     Else
                         If registerpassword.Text = registerconfirmpassword.Text Then
                         accountregistration()
                         Else
-                            resultregisterbutton.ForeColor = Color.Red
-                            resultregisterbutton.Text = "Password and the confirmation password doesn't match."
+                            resultregisterlabel.ForeColor = Color.Red
+                            resultregisterlabel.Text = "Password and the confirmation password doesn't match."
                         End If
                     End If
                 End If
@@ -75,19 +75,19 @@ Public Class Form1
         sr.Close()
         res.Close()
         If result = "3" Then
-            resultregisterbutton.ForeColor = Color.Lime
-            resultregisterbutton.Text = "Account successfully created, you may login now."
+            resultregisterlabel.ForeColor = Color.Lime
+            resultregisterlabel.Text = "Account successfully created, you may login now."
             Timer1.Interval = 5000
             Timer1.Start()
             Exit Sub
         ElseIf result = "2" Then
-            resultregisterbutton.ForeColor = Color.Red
-            resultregisterbutton.Text = "Account already exists, please try another one."
+            resultregisterlabel.ForeColor = Color.Red
+            resultregisterlabel.Text = "Account already exists, please try another one."
             Exit Sub
         End If
 GotoError:
-        resultregisterbutton.ForeColor = Color.Red
-        resultregisterbutton.Text = "404 Error, Unexpected error!"
+        resultregisterlabel.ForeColor = Color.Red
+        resultregisterlabel.Text = "404 Error, Unexpected error!"
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click

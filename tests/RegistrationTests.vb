@@ -65,11 +65,11 @@ Public Class RegistrationTests
         Dim password = "secret" & Guid.NewGuid().ToString("N")
         Using service As New AccountService(), form = OpenPanel(username, "player@example.com", password, password)
             form.RegisterAccount.PerformClick()
-            Assert.Equal("Account successfully created, you may login now.", form.resultregisterbutton.Text)
-            Assert.Equal(Color.Lime, form.resultregisterbutton.ForeColor)
+            Assert.Equal("Account successfully created, you may login now.", form.resultregisterlabel.Text)
+            Assert.Equal(Color.Lime, form.resultregisterlabel.ForeColor)
             form.RegisterAccount.PerformClick()
-            Assert.Equal("Account already exists, please try another one.", form.resultregisterbutton.Text)
-            Assert.Equal(Color.Red, form.resultregisterbutton.ForeColor)
+            Assert.Equal("Account already exists, please try another one.", form.resultregisterlabel.Text)
+            Assert.Equal(Color.Red, form.resultregisterlabel.ForeColor)
             LauncherTests.PumpUntil(Function() Not form.Panel1.Visible, 6)
             Assert.False(form.Panel1.Visible)
             Assert.Contains("/Launcher/index.php?action=1", service.Log)
@@ -81,7 +81,7 @@ Public Class RegistrationTests
     Public Sub NoServiceGivesUnexpectedError()
         Using form = OpenPanel("player", "player@example.com", "secret", "secret")
             form.RegisterAccount.PerformClick()
-            Assert.Equal("404 Error, Unexpected error!", form.resultregisterbutton.Text)
+            Assert.Equal("404 Error, Unexpected error!", form.resultregisterlabel.Text)
         End Using
     End Sub
 
@@ -94,8 +94,8 @@ Public Class RegistrationTests
     Public Sub FieldChecksStopTheRequest(username As String, email As String, password As String, confirmation As String, message As String)
         Using service As New AccountService(), form = OpenPanel(username, email, password, confirmation)
             form.RegisterAccount.PerformClick()
-            Assert.Equal(message, form.resultregisterbutton.Text)
-            Assert.Equal(Color.Red, form.resultregisterbutton.ForeColor)
+            Assert.Equal(message, form.resultregisterlabel.Text)
+            Assert.Equal(Color.Red, form.resultregisterlabel.ForeColor)
         End Using
     End Sub
 End Class
